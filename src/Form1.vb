@@ -328,6 +328,8 @@ Public Class Form1
             RoomArea = AnswerBox.Text
         Catch
             AnswerBox.Text = "Error"
+            LogoPic.Select()
+            Exit Sub
         End Try
 
         Try
@@ -339,6 +341,8 @@ Public Class Form1
             NoOfExtra = RoomExtra / 1.37
         Catch
             AnswerBox.Text = "Error"
+            LogoPic.Select()
+            Exit Sub
         End Try
 
         AnswerBox.Text = "Rolls: " & NoOfRolls & ", Lin Metres: "

@@ -77,6 +77,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub UnderlayDispatchedShowsErrorForNoAreaOrTooManyRolls()
+        Assert.Equal("Error", Click("Button4", "Button0", "ButtonUnderlayOut", "ButtonC", "ButtonUnderlayOut"))
+        Assert.Equal("Error", Click("ButtonC", "Button9", "Button9", "Button9", "Button9", "Button9", "Button9", "Button9", "Button9", "Button9", "Button9", "Button9", "ButtonUnderlayOut"))
+    End Sub
+
+    <Fact>
     Sub UnderlayDeliveredGivesTheAreaOfTheRolls()
         Assert.Equal("45.21m²", Click("Button3", "ButtonUnderlayIn"))
         Assert.Equal("Error", Click("ButtonC", "ButtonUnderlayIn"))
