@@ -350,10 +350,10 @@ Public Class Form1
         ' The value is truncated to one decimal place, not rounded. When the third character is
         ' "." the integer part has two digits and four characters are kept, so "12.345" becomes
         ' "12.3". Otherwise three are kept, so "7.197" becomes "7.1".
-        If (Mid(NoOfExtra.ToString, 3, 1) = ".") Then
-            AnswerBox.Text = NoOfRolls & " Rolls, " & Mid(NoOfExtra.ToString, 1, 4) & " Lin Metres"
+        If (Mid(CDec(NoOfExtra).ToString, 3, 1) = ".") Then
+            AnswerBox.Text = NoOfRolls & " Rolls, " & Mid(CDec(NoOfExtra).ToString, 1, 4) & " Lin Metres"
         Else
-            AnswerBox.Text = NoOfRolls & " Rolls, " & Mid(NoOfExtra.ToString, 1, 3) & " Lin Metres"
+            AnswerBox.Text = NoOfRolls & " Rolls, " & Mid(CDec(NoOfExtra).ToString, 1, 3) & " Lin Metres"
         End If
 
         LogoPic.Select()

@@ -74,6 +74,7 @@ Public Class Form1Tests
     Sub UnderlayDispatchedGivesRollsAndLinearMetresCutToOneDecimal()
         Assert.Equal("2 Rolls, 7.1 Lin Metres", Click("Button4", "Button0", "ButtonUnderlayOut"))
         Assert.Equal("0 Rolls, 10.2 Lin Metres", Click("ButtonC", "Button1", "Button4", "ButtonUnderlayOut"))
+        Assert.Equal("11 Rolls, 0.0 Lin Metres", Click("ButtonC", "Button1", "Button6", "Button5", "ButtonDot", "Button7", "Button7", "ButtonUnderlayOut"))
     End Sub
 
     <Fact>
