@@ -106,7 +106,7 @@ Public Class Form1
     ''' LogoPic.Select(). Only numpad digits and the numpad decimal key are mapped; top-row digits
     ''' are ignored.
     ''' </summary>
-    Private Sub Form1_Keys(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles LogoPic.KeyDown
+    Private Sub LogoPic_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles LogoPic.KeyDown
         If e.KeyCode = Keys.NumPad0 Then
             Zero()
         ElseIf e.KeyCode = Keys.NumPad1 Then
